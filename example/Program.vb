@@ -1,0 +1,15 @@
+''' <summary>
+''' Creates a Vehicle and an InventoryVehicle from the eight constructor arguments on the command line
+''' and prints each one's class name and stored fields.
+''' </summary>
+Module Program
+    Sub Main(ByVal strArgs As String())
+        For Each objVehicle As Object In {New Vehicle(strArgs(0), strArgs(1), strArgs(2), strArgs(3), CInt(strArgs(4)), CDbl(strArgs(5)), strArgs(6), CDec(strArgs(7))),
+                                          New InventoryVehicle(strArgs(0), strArgs(1), strArgs(2), strArgs(3), CInt(strArgs(4)), CDbl(strArgs(5)), strArgs(6), CDec(strArgs(7)))}
+            Console.WriteLine(objVehicle.GetType().Name)
+            For Each objField As FieldInfo In objVehicle.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+                Console.WriteLine(objField.Name & " = " & objField.GetValue(objVehicle))
+            Next
+        Next
+    End Sub
+End Module
