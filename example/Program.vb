@@ -4,10 +4,11 @@
 ''' </summary>
 Module Program
     Sub Main(ByVal strArgs As String())
-        For Each objVehicle As Object In {New Vehicle(strArgs(0), strArgs(1), strArgs(2), strArgs(3), CInt(strArgs(4)), CDbl(strArgs(5)), strArgs(6), CDec(strArgs(7))),
-                                          New InventoryVehicle(strArgs(0), strArgs(1), strArgs(2), strArgs(3), CInt(strArgs(4)), CDbl(strArgs(5)), strArgs(6), CDec(strArgs(7)))}
-            Console.WriteLine(objVehicle.GetType().Name)
-            For Each objField As FieldInfo In objVehicle.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim objArgs As Object() = {strArgs(0), strArgs(1), strArgs(2), strArgs(3), CInt(strArgs(4)), CDbl(strArgs(5)), strArgs(6), CDec(strArgs(7))}
+        For Each objType As Type In {GetType(Vehicle), GetType(InventoryVehicle)}
+            Dim objVehicle As Object = Activator.CreateInstance(objType, objArgs)
+            Console.WriteLine(objType.Name)
+            For Each objField As FieldInfo In objType.GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
                 Console.WriteLine(objField.Name & " = " & objField.GetValue(objVehicle))
             Next
         Next
