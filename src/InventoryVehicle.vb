@@ -5,7 +5,7 @@ Friend Class InventoryVehicle
     Private strNumber As String
     Private intYear As Integer
     Private dblMileage As Double
-    Private [checked] As Object
+    Private checked As Object
     ''' <summary>
     ''' Decimal keeps the price exact in base ten, unlike the Double used for mileage.
     ''' </summary>
@@ -15,7 +15,7 @@ Friend Class InventoryVehicle
     ''' Every argument is stored as passed, without validation, so callers must supply sensible
     ''' values.
     ''' </summary>
-    Public Sub New(ByVal strColor As String, ByVal strMake As String, ByVal strModel As String, ByVal strNumber As String, ByVal intYear As Integer, ByVal dblMileage As Double, ByVal [checked] As Object, ByVal decStandardPrice As Decimal)
+    Public Sub New(ByVal strColor As String, ByVal strMake As String, ByVal strModel As String, ByVal strNumber As String, ByVal intYear As Integer, ByVal dblMileage As Double, ByVal checked As Object, ByVal decStandardPrice As Decimal)
         MyBase.New()
 
         Me.strColor = strColor
@@ -24,7 +24,7 @@ Friend Class InventoryVehicle
         Me.strNumber = strNumber
         Me.intYear = intYear
         Me.dblMileage = dblMileage
-        Me.[checked] = [checked]
+        Me.checked = checked
         Me.decStandardPrice = decStandardPrice
     End Sub
 
